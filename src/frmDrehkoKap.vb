@@ -79,6 +79,7 @@ Linksklick:
                     GoTo Linksklick
             End Select
 
+            e.KeyChar = ","c   'Punkt wird Komma
             If InStr(.Text, ",") < 1 Then
                 ' Empty or fully selected text is replaced by "0,"; a second comma is swallowed.
                 If .TextLength = 0 Or .SelectionLength = .TextLength Then
@@ -115,6 +116,7 @@ Linksklick:
                     GoTo Linksklick
             End Select
 
+            e.KeyChar = ","c   'Punkt wird Komma
             If InStr(.Text, ",") < 1 Then
                 ' Same separator rule as txtSpalt.
                 If .TextLength = 0 Or .SelectionLength = .TextLength Then
