@@ -102,16 +102,12 @@ Public Class FormTests
         Assert.True(f.IsDisposed)
     End Sub
 
-    <Fact>
-    Sub LeeresFeldRechnetNicht()
-        Eingabe("20", "", "1", "5")
-        Assert.Equal(1, KlickMitMeldung("btnKapaz"))
-        Assert.Equal("", f.Controls("txtKap").Text)
-    End Sub
-
-    <Fact>
-    Sub NullWertRechnetNicht()
-        Eingabe("0", "2", "1", "5")
+    ' A field left empty, then a zero value: each shows its message box and nothing is computed.
+    <Theory>
+    <InlineData("20", "", "1", "5")>
+    <InlineData("0", "2", "1", "5")>
+    Sub FehlerRechnetNicht(r As String, s As String, u As String, p As String)
+        Eingabe(r, s, u, p)
         Assert.Equal(1, KlickMitMeldung("btnKapaz"))
         Assert.Equal("", f.Controls("txtKap").Text)
     End Sub
