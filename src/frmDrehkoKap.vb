@@ -2,7 +2,7 @@ Public Class frmDrehkoKap
 #Region "Berechnung"
     Dim R, S, A, D As Single
     Dim PZ As Byte
-    Dim Kap As Integer
+    Dim Kap As Single
     Sub Rechnen()
         R = txtRRadius.Text     'Radius der Platten
         S = txtSpalt.Text       'Spalt zw. Platten
@@ -10,12 +10,12 @@ Public Class frmDrehkoKap
         PZ = txtPlatten.Text    'Anzahl der Platten
         D = txtSpannung.Text    'Spannungsfestigkeit in kV
         A = (R ^ 2) * 3.1415 - R * S
-        ' Kap is an Integer, so the per-sector value is rounded here, before it is multiplied.
-        ' Example: R=20, S=2, D=1 gives A = 1256.6 − 40 = 1216.6 and 0.00885 · 1216.6 = 10.77,
-        ' stored as 11. With 5 plates that makes 11 · 4 = 44 pF.
+        ' Kap is rounded to whole pF only when it is shown, after it is multiplied.
+        ' Example: R=20, S=2, D=1 gives A = 1256.6 − 40 = 1216.6 and 0.00885 · 1216.6 = 10.77.
+        ' With 5 plates that makes 10.77 · 4 = 43.08, shown as 43 pF.
         Kap = (0.00885 * A) / D
         Kap = Kap * (PZ - 1)    'Ein Drehko aus 4 bewegl. und 5 festen Platten hat 4 bewegliche Sektoren.
-        txtKap.Text = Kap
+        txtKap.Text = CInt(Kap)
         ' The voltage rating is shown unchanged as the plate spacing in mm, i.e. 1 mm per kV.
         txtAbstand.Text = D
     End Sub

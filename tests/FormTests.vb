@@ -65,7 +65,7 @@ Public Class FormTests
     Sub Kapazitaet()
         Eingabe("20", "2", "1", "5")
         Klick("btnKapaz")
-        Assert.Equal("44", f.Controls("txtKap").Text)
+        Assert.Equal("43", f.Controls("txtKap").Text)
         Assert.Equal("1", f.Controls("txtAbstand").Text)
     End Sub
 
@@ -80,6 +80,9 @@ Public Class FormTests
         Assert.Equal("2,5", f.Controls("txtSpalt").Text)
         Tippe("txtSpannung", ".5,")
         Assert.Equal("0,5", f.Controls("txtSpannung").Text)
+        f.Controls("txtSpannung").Text = ""
+        Tippe("txtSpannung", "1.5")
+        Assert.Equal("1,5", f.Controls("txtSpannung").Text)
         Tippe("txtPlatten", "1,.a2")
         Assert.Equal("12", f.Controls("txtPlatten").Text)
     End Sub
