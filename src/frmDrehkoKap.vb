@@ -30,7 +30,7 @@ Public Class frmDrehkoKap
                 Case 44   'Komma
                 Case 46   'Punkt
                 Case Else
-                    GoTo Linksklick
+                    GoTo AndereTasten
             End Select
 
             TastenInhalt = .Text
@@ -48,7 +48,7 @@ Public Class frmDrehkoKap
 
             Exit Sub
 
-Linksklick:
+AndereTasten:
             Select Case Asc(e.KeyChar)
                 Case 48   'Null
                     TastenInhalt = .Text
@@ -76,7 +76,7 @@ Linksklick:
                 Case 44   'Komma
                 Case 46   'Punkt
                 Case Else
-                    GoTo Linksklick
+                    GoTo AndereTasten
             End Select
 
             e.KeyChar = ","c   'Punkt wird Komma
@@ -93,7 +93,7 @@ Linksklick:
 
             Exit Sub
 
-Linksklick:
+AndereTasten:
             Select Case Asc(e.KeyChar)
                 Case 48 To 57  'alle Zahlen
                     Exit Sub
@@ -113,7 +113,7 @@ Linksklick:
                 Case 44   'Komma
                 Case 46   'Punkt
                 Case Else
-                    GoTo Linksklick
+                    GoTo AndereTasten
             End Select
 
             e.KeyChar = ","c   'Punkt wird Komma
@@ -130,7 +130,7 @@ Linksklick:
 
             Exit Sub
 
-Linksklick:
+AndereTasten:
             Select Case Asc(e.KeyChar)
                 Case 48 To 57  'alle Zahlen
                     Exit Sub
