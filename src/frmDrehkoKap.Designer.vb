@@ -25,7 +25,7 @@ Partial Class frmDrehkoKap
         Me.lblRRadius = New System.Windows.Forms.Label
         Me.txtRRadius = New System.Windows.Forms.TextBox
         Me.Label8 = New System.Windows.Forms.Label
-        Me.lblSRadius = New System.Windows.Forms.Label
+        Me.lblSpalt = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.txtSpalt = New System.Windows.Forms.TextBox
         Me.Label5 = New System.Windows.Forms.Label
@@ -97,16 +97,16 @@ Partial Class frmDrehkoKap
         Me.Label8.TabIndex = 46
         Me.Label8.Text = "mm"
         '
-        'lblSRadius
+        'lblSpalt
         '
-        Me.lblSRadius.AutoSize = True
-        Me.lblSRadius.Location = New System.Drawing.Point(18, 333)
-        Me.lblSRadius.MinimumSize = New System.Drawing.Size(130, 13)
-        Me.lblSRadius.Name = "lblSRadius"
-        Me.lblSRadius.Size = New System.Drawing.Size(130, 13)
-        Me.lblSRadius.TabIndex = 47
-        Me.lblSRadius.Text = "Spalt S:"
-        Me.lblSRadius.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lblSpalt.AutoSize = True
+        Me.lblSpalt.Location = New System.Drawing.Point(18, 333)
+        Me.lblSpalt.MinimumSize = New System.Drawing.Size(130, 13)
+        Me.lblSpalt.Name = "lblSpalt"
+        Me.lblSpalt.Size = New System.Drawing.Size(130, 13)
+        Me.lblSpalt.TabIndex = 47
+        Me.lblSpalt.Text = "Spalt S:"
+        Me.lblSpalt.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'Label2
         '
@@ -307,7 +307,7 @@ Partial Class frmDrehkoKap
         Me.Controls.Add(Me.lblSpannung)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.txtSpalt)
-        Me.Controls.Add(Me.lblSRadius)
+        Me.Controls.Add(Me.lblSpalt)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.txtRRadius)
         Me.Controls.Add(Me.lblRRadius)
@@ -331,7 +331,7 @@ Partial Class frmDrehkoKap
     Friend WithEvents lblRRadius As System.Windows.Forms.Label
     Friend WithEvents txtRRadius As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents lblSRadius As System.Windows.Forms.Label
+    Friend WithEvents lblSpalt As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txtSpalt As System.Windows.Forms.TextBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
