@@ -62,7 +62,7 @@ AndereTasten:
                 Case 49 To 57  'Ziffern 1 bis 9
                     Exit Sub
 
-                Case 8
+                Case Keys.Back
                     Exit Sub
 
             End Select
@@ -98,7 +98,7 @@ AndereTasten:
                 Case 48 To 57  'alle Zahlen
                     Exit Sub
 
-                Case 8
+                Case Keys.Back
                     Exit Sub
 
             End Select
@@ -135,7 +135,7 @@ AndereTasten:
                 Case 48 To 57  'alle Zahlen
                     Exit Sub
 
-                Case 8
+                Case Keys.Back
                     Exit Sub
 
             End Select
@@ -148,7 +148,7 @@ AndereTasten:
             ' Only digits and Backspace get through, so the plate count stays a whole number.
             Select Case Asc(e.KeyChar)
                 Case 48 To 57  'alle Zahlen
-                Case 8
+                Case Keys.Back
                 Case Else
                     e.Handled = True
             End Select
