@@ -22,7 +22,6 @@ Public Class frmDrehkoKap
 #End Region
 #Region "Eingabe üb_TastenKontrolle"
     Private Sub txtRRadius_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRRadius.KeyPress
-        Dim TastenInhalt As String
         With txtRRadius
             ' Comma and period both end up as a comma, so this field only ever holds a decimal
             ' comma, and at most one.
@@ -33,11 +32,10 @@ Public Class frmDrehkoKap
                     GoTo AndereTasten
             End Select
 
-            TastenInhalt = .Text
-            If TastenInhalt.IndexOf(",") > -1 Then
+            If .Text.IndexOf(",") > -1 Then
                 e.Handled = True
             Else
-                If TastenInhalt.Length = 0 Then
+                If .Text.Length = 0 Then
                     .AppendText("0,")
                     e.Handled = True
                 Else
@@ -51,9 +49,8 @@ Public Class frmDrehkoKap
 AndereTasten:
             Select Case Asc(e.KeyChar)
                 Case 48   'Null
-                    TastenInhalt = .Text
                     ' A second 0 after a lone "0" becomes "0," instead of "00".
-                    If TastenInhalt.IndexOf("0") = 0 And TastenInhalt.Length = 1 Then
+                    If .Text.IndexOf("0") = 0 And .Text.Length = 1 Then
                         .AppendText(",")
                         e.Handled = True
                     End If
